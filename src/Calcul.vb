@@ -35,7 +35,7 @@ Public Partial Class Calcul
 	End Sub
 	
 	Public Sub CalculLoad(sender As System.Object, e As System.EventArgs)
-		tableau.Image = image.fromfile(Application.StartupPath & "\data\imcadulte.png")
+		tableau.Image = image.fromfile(Application.StartupPath & "/data/imcadulte.png")
 		xi = Convert.ToInt32((num2.Value - 140) * 4 + 58)
 		yi = Convert.ToDouble(200 - num3.Value) * 2.3 + 29
 	End Sub
@@ -59,9 +59,9 @@ Public Partial Class Calcul
 		' 3.1329 ≈ 20.1.
 		val1.text = formatnumber(num3.value/((num2.value/100)*((num2.value/100))),1)
 		' This reads the rounded index back from val1, so it must run after the line above; S1 is
-		' 1 for homme, 0 for femme. With 20.1, 63 kg and a man: 24.12 + 14.49 − 10.83 − 5.4 ≈
-		' 22.4.
-		val2.text = formatnumber(1.2*val1.text+0.23*num3.value-10.83*S1-5.4,1)
+		' 1 for homme, 0 for femme. With 20.1, 40 years and a man: 24.12 + 9.2 − 10.83 − 5.4 ≈
+		' 17.1.
+		val2.text = formatnumber(1.2*val1.text+0.23*num1.value-10.83*S1-5.4,1)
 		' S2 is 4 for homme, 2.5 for femme: at 177 cm, 77 − 27 / 4 ≈ 70.3 for a man and 77 − 27 /
 		' 2.5 = 66.2 for a woman.
 		val3.text = formatnumber(num2.value-100-((num2.value-150)/S2),1)
@@ -112,7 +112,7 @@ Public Partial Class Calcul
 		num4.value = 76
 		num5.value = 89
 		tableau.Refresh
-		tableau.image = image.fromfile(Application.StartupPath & "\data\imcadulte.png")
+		tableau.image = image.fromfile(Application.StartupPath & "/data/imcadulte.png")
 		val1.text = nothing
 		val2.text = nothing
 		val3.text = nothing
@@ -138,10 +138,10 @@ Public Partial Class Calcul
 		num5.value = 82
 		tableau.Refresh
 		if rb3.Checked=true then
-			tableau.image = image.fromfile(Application.StartupPath & "\data\imcgarcon.png")
+			tableau.image = image.fromfile(Application.StartupPath & "/data/imcgarcon.png")
 		End If
 		if rb4.Checked=true then 
-			tableau.image = image.fromfile(Application.StartupPath & "\data\imcfille.png")
+			tableau.image = image.fromfile(Application.StartupPath & "/data/imcfille.png")
 		End If
 		val1.text = nothing
 		val2.text = nothing
@@ -156,7 +156,7 @@ Public Partial Class Calcul
 		S1=1
 		S2=4
 		if rb2.Checked=true then
-			tableau.image = image.fromfile(Application.StartupPath & "\data\imcgarcon.png")
+			tableau.image = image.fromfile(Application.StartupPath & "/data/imcgarcon.png")
 		end if
 		val8.text = "1,00"
 		If num1.value <= 60 and num1.value >= 41 then
@@ -182,7 +182,7 @@ Public Partial Class Calcul
 		S1=0
 		S2=2.5
 		if rb2.Checked=true then
-			tableau.image = image.fromfile(Application.startupPath & "\data\imcfille.png")
+			tableau.image = image.fromfile(Application.startupPath & "/data/imcfille.png")
 		end if
 		val8.text = "0,80"
 		If num1.value <= 60 and num1.value >= 41 then
