@@ -11,17 +11,20 @@ Public Class CalculTests
 		Return CType(Ctl(c, "tableau").Image, Bitmap).GetPixel(0, 0)
 	End Function
 	
+	Function Results() As String()
+		Return {1, 2, 3, 4, 5, 6, 7}.Select(Function(i) CStr(Ctl(c, "val" & i).Text)).ToArray()
+	End Function
+	
 	Sub AssertResultsCleared()
-		For i As Integer = 1 To 7
-			Assert.Equal("", Ctl(c, "val" & i).Text)
-		Next
+		Assert.Equal(Enumerable.Repeat("", 7), Results())
 		Assert.False(Ctl(c, "rtb1").Visible)
 	End Sub
 	
-	Sub AssertRange(name As String, min As Integer, max As Integer, value As Integer)
-		Dim n As NumericUpDown = Ctl(c, name)
-		Assert.Equal({min, max, value}, {n.Minimum, n.Maximum, n.Value}.Select(Function(d) CInt(d)))
-	End Sub
+	' Minimum, maximum and value of age, height, weight, waist and hip.
+	Function Ranges() As Integer()
+		Return {1, 2, 3, 4, 5}.Select(Function(i) CType(Ctl(c, "num" & i), NumericUpDown)).
+			SelectMany(Function(n) {n.Minimum, n.Maximum, n.Value}).Select(Function(d) CInt(d)).ToArray()
+	End Function
 	
 	Sub AssertIma(min As String, max As String)
 		Assert.Equal({min, max}, {CStr(Ctl(c, "val10").Text), CStr(Ctl(c, "val9").Text)})
@@ -43,7 +46,7 @@ Public Class CalculTests
 	
 	Function Calculate() As String()
 		c.OpcalcClick(Ctl(c, "opcalc"), EventArgs.Empty)
-		Return {1, 2, 3, 4, 5, 6, 7}.Select(Function(i) CStr(Ctl(c, "val" & i).Text)).ToArray()
+		Return Results()
 	End Function
 	
 	Function ScreenPixel(x As Integer, y As Integer) As Color
@@ -80,28 +83,17 @@ Public Class CalculTests
 	
 	<Fact>
 	Public Sub CategorySetsRangesChartAndClears()
-		c.OpcalcClick(Nothing, EventArgs.Empty)
-		c.Op2Click(Nothing, EventArgs.Empty)
-		Ctl(c, "rb2").Checked = True
-		AssertRange("num1", 1, 18, 12)
-		AssertRange("num2", 60, 190, 110)
-		AssertRange("num3", 10, 140, 25)
-		AssertRange("num4", 20, 180, 60)
-		AssertRange("num5", 20, 180, 82)
-		Assert.Equal(Garcon, Chart())
-		Assert.Equal("garçon", Ctl(c, "rb3").Text)
-		AssertResultsCleared()
-		
-		c.OpcalcClick(Nothing, EventArgs.Empty)
-		Ctl(c, "rb1").Checked = True
-		AssertRange("num1", 18, 70, 40)
-		AssertRange("num2", 140, 210, 177)
-		AssertRange("num3", 30, 200, 63)
-		AssertRange("num4", 20, 180, 76)
-		AssertRange("num5", 20, 180, 89)
-		Assert.Equal(Adulte, Chart())
-		Assert.Equal("homme", Ctl(c, "rb3").Text)
-		AssertResultsCleared()
+		For Each category In {
+				("rb2", {1, 18, 12, 60, 190, 110, 10, 140, 25, 20, 180, 60, 20, 180, 82}, Garcon, "garçon"),
+				("rb1", {18, 70, 40, 140, 210, 177, 30, 200, 63, 20, 180, 76, 20, 180, 89}, Adulte, "homme")}
+			c.OpcalcClick(Nothing, EventArgs.Empty)
+			c.Op2Click(Nothing, EventArgs.Empty)
+			Ctl(c, category.Item1).Checked = True
+			Assert.Equal(category.Item2, Ranges())
+			Assert.Equal(category.Item3, Chart())
+			Assert.Equal(category.Item4, Ctl(c, "rb3").Text)
+			AssertResultsCleared()
+		Next
 	End Sub
 	
 	<Fact>
@@ -125,14 +117,12 @@ Public Class CalculTests
 	
 	<Fact>
 	Public Sub AgeBandsSetImaLimits()
-		For Each sexe In {"rb3", "rb4"}
-			Ctl(c, sexe).Checked = True
-			For Each band In If(sexe = "rb3",
-				{({40, "8", "19"}), ({41, "11", "22"}), ({60, "11", "22"}), ({61, "13", "25"})},
-				{({40, "21", "33"}), ({41, "23", "35"}), ({60, "23", "35"}), ({61, "24", "36"})})
-				Ctl(c, "num1").Value = band(0)
-				AssertIma(band(1), band(2))
-			Next
+		For Each band In {
+				("rb3", 40, "8", "19"), ("rb3", 41, "11", "22"), ("rb3", 60, "11", "22"), ("rb3", 61, "13", "25"),
+				("rb4", 40, "21", "33"), ("rb4", 41, "23", "35"), ("rb4", 60, "23", "35"), ("rb4", 61, "24", "36")}
+			Ctl(c, band.Item1).Checked = True
+			Ctl(c, "num1").Value = band.Item2
+			AssertIma(band.Item3, band.Item4)
 		Next
 	End Sub
 	
