@@ -93,6 +93,8 @@ Public Partial Class Calcul
 		rect.Height = 5
 		Dim gfx As Graphics = tableau.CreateGraphics()
 		gfx.FillRectangle(sbr, rect)
+		gfx.Dispose()
+		sbr.Dispose()
 	End Sub
 	
 	Sub Rb1CheckedChanged(sender As System.Object, e As System.EventArgs)
