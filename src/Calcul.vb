@@ -1,7 +1,7 @@
 Public Partial Class Calcul
 	
-	Dim S1 As Decimal
-	Dim S2 As Double
+	Dim Sexe As Decimal
+	Dim Diviseur_Poids_Ideal As Double
 	Dim xi as integer
 	Dim yi as double
 	Dim Position_Souris_X As Integer 
@@ -30,8 +30,8 @@ Public Partial Class Calcul
 	Public Sub New()
 		' The Me.InitializeComponent call is required for Windows Forms designer support.
 		Me.InitializeComponent()
-		S1 = 1
-		S2 = 4
+		Sexe = 1
+		Diviseur_Poids_Ideal = 4
 	End Sub
 	
 	Public Sub CalculLoad(sender As System.Object, e As System.EventArgs)
@@ -58,13 +58,13 @@ Public Partial Class Calcul
 		' Body mass index is weight over height in metres squared: 63 kg at 177 cm gives 63 /
 		' 3.1329 ≈ 20.1.
 		val1.text = formatnumber(num3.value/((num2.value/100)*((num2.value/100))),1)
-		' This reads the rounded index back from val1, so it must run after the line above; S1 is
-		' 1 for homme, 0 for femme. With 20.1, 40 years and a man: 24.12 + 9.2 − 10.83 − 5.4 ≈
+		' This reads the rounded index back from val1, so it must run after the line above; Sexe
+		' is 1 for homme, 0 for femme. With 20.1, 40 years and a man: 24.12 + 9.2 − 10.83 − 5.4 ≈
 		' 17.1.
-		val2.text = formatnumber(1.2*val1.text+0.23*num1.value-10.83*S1-5.4,1)
-		' S2 is 4 for homme, 2.5 for femme: at 177 cm, 77 − 27 / 4 ≈ 70.3 for a man and 77 − 27 /
-		' 2.5 = 66.2 for a woman.
-		val3.text = formatnumber(num2.value-100-((num2.value-150)/S2),1)
+		val2.text = formatnumber(1.2*val1.text+0.23*num1.value-10.83*Sexe-5.4,1)
+		' Diviseur_Poids_Ideal is 4 for homme, 2.5 for femme: at 177 cm, 77 − 27 / 4 ≈ 70.3 for a
+		' man and 77 − 27 / 2.5 = 66.2 for a woman.
+		val3.text = formatnumber(num2.value-100-((num2.value-150)/Diviseur_Poids_Ideal),1)
 		' Maximum and minimum weights are the heights at index 25 and 18: 3.1329 × 25 ≈ 78.3 and
 		' 3.1329 × 18 ≈ 56.4.
 		val4.text = formatnumber(((num2.value/100)*(num2.value/100))*25,1)
@@ -155,8 +155,8 @@ Public Partial Class Calcul
 		rtb1.visible = False
 	End Sub
 	Sub Rb3CheckedChanged(sender As System.Object, e As System.EventArgs)
-		S1=1
-		S2=4
+		Sexe=1
+		Diviseur_Poids_Ideal=4
 		if rb2.Checked=true then
 			tableau.image = image.fromfile(Application.StartupPath & "/data/imcgarcon.png")
 		end if
@@ -181,8 +181,8 @@ Public Partial Class Calcul
 		rtb1.visible = False
 	End Sub
 	Sub Rb4CheckedChanged(sender As System.Object, e As System.EventArgs)
-		S1=0
-		S2=2.5
+		Sexe=0
+		Diviseur_Poids_Ideal=2.5
 		if rb2.Checked=true then
 			tableau.image = image.fromfile(Application.startupPath & "/data/imcfille.png")
 		end if
