@@ -37,7 +37,7 @@ Public Partial Class Calcul
 	Public Sub CalculLoad(sender As System.Object, e As System.EventArgs)
 		tableau.Image = image.fromfile(Application.StartupPath & "/data/imcadulte.png")
 		xi = Convert.ToInt32((num2.Value - 140) * 4 + 58)
-		yi = Convert.ToDouble(200 - num3.Value) * 2.3 + 29
+		yi = (200 - num3.Value) * 2.3 + 29
 	End Sub
 	Sub Op1Click(sender As System.Object, e As System.EventArgs)
 		End
@@ -79,7 +79,7 @@ Public Partial Class Calcul
 			' This is the same adult mapping as at load: 177 cm gives x = 206 and 63 kg gives y ≈
 			' 344.
 			xi = Convert.ToInt32((num2.Value - 140) * 4 + 58)
-			yi = Convert.ToDouble(200 - num3.Value) * 2.3 + 29
+			yi = (200 - num3.Value) * 2.3 + 29
 		Elseif rb2.checked = true
 			' The child chart uses age for x and index for y: age 12 with an index of 20.7 gives x
 			' = 240 and y = 226.
@@ -213,16 +213,16 @@ Public Partial Class Calcul
 		op5.visible = True
 		' At 421 pixels wide, the chart area starting at x = 450 is cut off.
 		me.width = 421
-		Me.Top = ((Screen.PrimaryScreen.Bounds.Height.ToString()) - (Me.Height)) / 2
-		Me.Left = ((Screen.PrimaryScreen.Bounds.Width.ToString()) - (Me.Width)) / 2
+		Me.Top = (Screen.PrimaryScreen.Bounds.Height - Me.Height) / 2
+		Me.Left = (Screen.PrimaryScreen.Bounds.Width - Me.Width) / 2
 		rtb1.visible = false
 	End Sub
 	Sub Op5Click(sender As System.Object, e As System.EventArgs)
 		op5.visible = false
 		op4.visible = true
 		me.width = 840
-		Me.Top = ((Screen.PrimaryScreen.Bounds.Height.ToString()) - (Me.Height)) / 2
-		Me.Left = ((Screen.PrimaryScreen.Bounds.Width.ToString()) - (Me.Width)) / 2
+		Me.Top = (Screen.PrimaryScreen.Bounds.Height - Me.Height) / 2
+		Me.Left = (Screen.PrimaryScreen.Bounds.Width - Me.Width) / 2
 		rtb1.visible = false
 	End Sub
 	
