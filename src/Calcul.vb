@@ -86,11 +86,8 @@ Public Partial Class Calcul
 			xi = Convert.ToInt32(num1.Value * 20)
 			yi = (32-val1.text)*20
 		End If 
-		' Only the position is used, since the size is then cut to a 5 by 5 dot.
-		Dim rect As Rectangle = New Rectangle(xi, yi, 360, 460)
+		Dim rect As Rectangle = New Rectangle(xi, yi, 5, 5)
 		Dim sbr = New SolidBrush(Color.Red)
-		rect.Width = 5
-		rect.Height = 5
 		Dim gfx As Graphics = tableau.CreateGraphics()
 		gfx.FillRectangle(sbr, rect)
 		gfx.Dispose()
